@@ -129,6 +129,7 @@ Public Class MutualesMovimientosDataSetTests
     Public Sub ClonesAreTypedAndRemovingTheTableClearsTheProperty()
         Dim ds = NewSetWithTwoRows()
         Dim setClone = Assert.IsType(Of MutualesMovimientosDataSet)(ds.Clone())
+        Assert.Same(setClone.Tables("MutualesMovimientos"), setClone.MutualesMovimientos)
         Assert.Equal(0, setClone.MutualesMovimientos.Count)
         Assert.Same(setClone.MutualesMovimientos.Columns("ID"), setClone.MutualesMovimientos.IDColumn)
         Dim tableClone = Assert.IsType(Of MutualesMovimientosDataSet.MutualesMovimientosDataTable)(ds.MutualesMovimientos.Clone())
